@@ -20,7 +20,7 @@ Public Class frmAccuracy
     ' explains the confidence level of the last verbal command.
     Private Sub lblLastAccuracy_Click(sender As Object, e As EventArgs)
 
-        Main.speak("this number indicates the level of confidence that the last verbal " & _
+        frmEngine.speak("this number indicates the level of confidence that the last verbal " & _
                    "command was understood.")
     End Sub
 
@@ -28,8 +28,8 @@ Public Class frmAccuracy
     Private Sub lblLastResult_Click(sender As Object, e As EventArgs) _
         Handles lblLastResult.Click
 
-        Call Main.unMute()
-        Call Main.resetTimer3()
+        Call frmEngine.unMute()
+        Call frmEngine.resetTimer3()
 
     End Sub
 End Class

@@ -38,13 +38,13 @@ Public Class frmTexts
         ' If less than two thirds of the width stays on screen, the panel snaps to hidden. For
         ' example, with screenWidth 1920 and Width 532, dropping it with Left above about 1565
         ' hides it.
-        If Me.Left > Main.screenWidth - (Me.Width * 2 / 3) Then
+        If Me.Left > frmEngine.screenWidth - (Me.Width * 2 / 3) Then
             textHide()
         End If
     End Sub
 
     Private Sub frmTexts_Click(sender As System.Object, e As System.EventArgs) Handles Me.Click
-        Main.speak("")
+        frmEngine.speak("")
     End Sub
 
     Private Sub Me1(ByVal sender As Object, _
@@ -70,13 +70,13 @@ Public Class frmTexts
         ' Trimming happens before writing, so the saved files never start or end with whitespace.
         TextBox6.Text = Trim(TextBox6.Text)
         Application.DoEvents()
-        frmComputerBuddy.WriteMe("text6.txt", TextBox6.Text)
+        frmIntroduction.WriteMe("text6.txt", TextBox6.Text)
         'paste
         TextBoxP1.Text = Trim(TextBoxP1.Text)
         TextBoxP2.Text = Trim(TextBoxP2.Text)
         Application.DoEvents()
-        frmComputerBuddy.WriteMe("paste1.txt", TextBoxP1.Text)
-        frmComputerBuddy.WriteMe("paste2.txt", TextBoxP2.Text)
+        frmIntroduction.WriteMe("paste1.txt", TextBoxP1.Text)
+        frmIntroduction.WriteMe("paste2.txt", TextBoxP2.Text)
 
     End Sub
 
@@ -128,10 +128,10 @@ Public Class frmTexts
     Sub speakCopied()
         ' The full sentence is spoken only the first time; later copies just say "copied".
         If cnt99 <> 99 Then
-            Main.speak("copied to the windows clipboard")
+            frmEngine.speak("copied to the windows clipboard")
             cnt99 = 99
         Else
-            Main.speak("copied")
+            frmEngine.speak("copied")
         End If
     End Sub
 
@@ -209,10 +209,10 @@ Public Class frmTexts
 
     Private Sub sayWWW()
         If cnt98 <> 98 Then
-            Main.speak(TextBoxCopy.Text + " , launched")
+            frmEngine.speak(TextBoxCopy.Text + " , launched")
             cnt98 = 98
         Else
-            Main.speak("launched")
+            frmEngine.speak("launched")
         End If
     End Sub
 
@@ -220,12 +220,12 @@ Public Class frmTexts
         On Error Resume Next
         If Trim(TextBoxCopy.Text) = "" Then
             System.Diagnostics.Process.Start("http://google.com/search?q=")
-            Main.speak("google")
+            frmEngine.speak("google")
         Else
             ' The text is escaped so spaces and "&" stay inside the q parameter.
             System.Diagnostics.Process.Start("http://www.google.com/search?hl=en&q=" + Uri.EscapeDataString(TextBoxCopy.Text) + _
                                                          "&aq=f&oq=")
-            Main.speak("searching, " + TextBoxCopy.Text)
+            frmEngine.speak("searching, " + TextBoxCopy.Text)
         End If
     End Sub
 
@@ -260,11 +260,11 @@ Public Class frmTexts
         picGoogle.Left = picEarth.Left
         Application.DoEvents()
         ' The form starts fully past the right screen edge, and textShow slides it in.
-        Me.Left = Main.screenWidth
+        Me.Left = frmEngine.screenWidth
     End Sub
 
     Public Sub textShow()
-        Me.Left = Main.screenWidth - 0
+        Me.Left = frmEngine.screenWidth - 0
         showFromRight()
         TextBox6.Select(0, 0)
         TextBox6.Focus()
@@ -273,7 +273,7 @@ Public Class frmTexts
     Public Sub textHide()
         ' Only the left strip stays on screen, e.g. Left = 1912 for screenWidth 1920 and an
         ' 8-pixel strip.
-        Me.Left = Main.screenWidth - lblLeftSide.Width
+        Me.Left = frmEngine.screenWidth - lblLeftSide.Width
     End Sub
 
     Private Sub showFromRight() ' just row 4 to move window
@@ -283,13 +283,13 @@ Public Class frmTexts
             ' The window slides left one pixel per step until it is no more than 4 pixels from
             ' fully visible. With 1920 and 532 it stops at 1392 after 528 steps. 1111 caps the
             ' loop.
-            If Not (Me.Left > Main.screenWidth - Me.Width + 4) Then Exit For
+            If Not (Me.Left > frmEngine.screenWidth - Me.Width + 4) Then Exit For
         Next
     End Sub
 
     Public Sub toggleRight()
         ' Any position left of the hidden spot counts as shown, including a partly dragged one.
-        If Me.Left < Main.screenWidth - lblLeftSide.Width Then
+        If Me.Left < frmEngine.screenWidth - lblLeftSide.Width Then
             textHide()
         Else
             textShow()
@@ -301,7 +301,7 @@ Public Class frmTexts
     End Sub
 
     Private Sub lbl3_Click(sender As System.Object, e As System.EventArgs) Handles lbl3.Click
-        Main.speak("important, there are 3 really quick ways to" _
+        frmEngine.speak("important, there are 3 really quick ways to" _
                    + " show/hide this window . one. verbally, say, computer, or tablet, right . two. tap the microphone icon in the notification area. three. tap the upper half of the right side of your screen. give all 3 a try.word " _
                    + " first, hide this window by tapping the word hide.")
     End Sub
@@ -309,10 +309,10 @@ Public Class frmTexts
     Private Sub toggleComputerBuddy()
         ' This hint is spoken once per form instance; the window is shown every time.
         If cnt97 <> 97 Then
-            Main.speak("you can also show the computer buddy window by pressing, and holding, the microphone icon, in the notification area")
+            frmEngine.speak("you can also show the computer buddy window by pressing, and holding, the microphone icon, in the notification area")
             cnt97 = 97
         End If
-        Main.ShowMySoundBuddy()
+        frmIntroduction.showContextMenu()
     End Sub
 
     Private Sub picGoogle_Click(sender As System.Object, e As System.EventArgs) Handles picGoogle.Click
