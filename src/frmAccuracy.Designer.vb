@@ -53,7 +53,7 @@ Partial Class frmAccuracy
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmAccuracy"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Last command results ..."
         Me.TopMost = True
         Me.ResumeLayout(False)

@@ -150,7 +150,7 @@ Partial Class frmVerbalCommands
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmVerbalCommands"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Computer Buddy Last Command Results ..."
         Me.TopMost = True
         CType(Me.picInfo, System.ComponentModel.ISupportInitialize).EndInit()
