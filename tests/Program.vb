@@ -13,6 +13,9 @@ Public Class Program
     <SetUp>
     Public Sub Start()
         Console.SetIn(microphone)
+        ' Under load Mono's Windows Forms at times fails to open the display once libgdiplus has
+        ' opened and closed it; a connection held for the run avoids that.
+        XOpenDisplay(Nothing)
         Dim application As New ComputerBuddy.My.MyApplication()
         Call application.GetType().GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(application, Nothing)
         Forms.frmEngine.Show()
