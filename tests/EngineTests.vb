@@ -80,7 +80,7 @@ Public Class EngineTests
     End Sub
 
     <Test>
-    Public Sub Job07_CommandsUnder80PercentOnlyShowTheirAccuracy()
+    Public Sub Job07_UnclearCommandsOnlyShowTheirAccuracy()
         Forms.frmEngine.meHide()
         Forms.frmVerbalCommands.lbl1.ForeColor = Color.WhiteSmoke
         Say("computer, k###")
