@@ -48,7 +48,7 @@ Public Class RightSideTests
         Raise(Panel.TextBox6, "OnMouseUp", Mouse())
         Assert.AreEqual("seewww.example.com", Panel.TextBoxCopy.Text)
         Assert.AreEqual("seewww.example.com", Clipboard.GetText())
-        Assert.AreEqual(1, Spoken().Length)
+        StringAssert.StartsWith("speak: copied", Spoken().Single())
         Assert.IsTrue(Panel.picGoogle.Visible)
     End Sub
 
