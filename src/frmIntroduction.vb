@@ -15,6 +15,7 @@ Public Class frmIntroduction
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        frmEngine.NotifyIcon2.Dispose()
         Application.Exit()
     End Sub
 End Class

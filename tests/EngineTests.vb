@@ -131,7 +131,8 @@ Public Class EngineTests
         Assert.IsTrue(Forms.frmVerbalCommands.Visible)
         Forms.frmVerbalCommands.Hide()
 
-        ' Exit asks the forms to close; here they refuse, so the run goes on.
+        ' Exit takes the tray icon away and asks the forms to close; here they refuse, so the run
+        ' goes on.
         Dim reasons As New List(Of CloseReason)
         Dim keepOpen As FormClosingEventHandler = Sub(sender, e)
                                                       reasons.Add(e.CloseReason)
@@ -139,8 +140,11 @@ Public Class EngineTests
                                                   End Sub
         Dim open = Application.OpenForms.Cast(Of Form)().ToList()
         open.ForEach(Sub(f) AddHandler f.FormClosing, keepOpen)
+        Dim iconGone = False
+        AddHandler Forms.frmEngine.NotifyIcon2.Disposed, Sub() iconGone = True
         Forms.frmIntroduction.ExitToolStripMenuItem.PerformClick()
         open.ForEach(Sub(f) RemoveHandler f.FormClosing, keepOpen)
         Assert.Contains(CloseReason.ApplicationExitCall, reasons)
+        Assert.IsTrue(iconGone)
     End Sub
 End Class
