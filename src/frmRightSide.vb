@@ -290,9 +290,9 @@ Public Class frmRightSide
 
     Sub paste1()
         If Trim(TextBoxP1.Text) <> "" Then
-            ' SendKeys types into the window that has focus, and it treats + ^ % ~ braces and
-            ' parentheses as key codes, not plain text.
-            SendKeys.Send(Trim(TextBoxP1.Text))
+            ' SendKeys types into the window that has focus; escapeKeys wraps + ^ % ~ braces and
+            ' parentheses so they are typed as plain text, not key codes.
+            SendKeys.Send(frmTexts.escapeKeys(Trim(TextBoxP1.Text)))
             Application.DoEvents()
             lblPaste1Command.ForeColor = Color.LightGreen
             lblPaste2Command.ForeColor = Color.WhiteSmoke
@@ -301,7 +301,7 @@ Public Class frmRightSide
 
     Sub paste2()
         If Trim(TextBoxP2.Text) <> "" Then
-            SendKeys.Send(Trim(TextBoxP2.Text))
+            SendKeys.Send(frmTexts.escapeKeys(Trim(TextBoxP2.Text)))
             Application.DoEvents()
             lblPaste2Command.ForeColor = Color.LightGreen
 

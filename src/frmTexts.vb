@@ -97,7 +97,7 @@ Public Class frmTexts
     End Sub
 
     ' SendKeys treats + ^ % ~ ( ) { } [ ] as commands; wrap them so they are typed as text
-    Private Function escapeKeys(ByVal text As String) As String
+    Shared Function escapeKeys(ByVal text As String) As String
         ' Each command character is wrapped in braces, so "a+b^c" becomes "a{+}b{^}c".
         Return Regex.Replace(text, "[+^%~(){}\[\]]", "{$0}")
     End Function

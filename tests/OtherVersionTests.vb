@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ComputerBuddy.My.MyProject
 Imports ComputerBuddy.Tests.Program
 
@@ -34,8 +33,7 @@ Public Class OtherVersionTests
         Assert.AreEqual("plain words", box.Text)
         box.FindForm().Dispose()
         ' Mono's SendKeys cannot type these characters even escaped, so the escaping is read directly.
-        Dim escapeKeys = GetType(ComputerBuddy.frmTexts).GetMethod("escapeKeys", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Assert.AreEqual("1{+}1=2 {(}a{^}b{)} 5{%} {~}{[}x{]} {{}y{}}", escapeKeys.Invoke(Forms.frmTexts, {"1+1=2 (a^b) 5% ~[x] {y}"}))
+        Assert.AreEqual("1{+}1=2 {(}a{^}b{)} 5{%} {~}{[}x{]} {{}y{}}", ComputerBuddy.frmTexts.escapeKeys("1+1=2 (a^b) 5% ~[x] {y}"))
     End Sub
 
     <Test>
