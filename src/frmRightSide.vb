@@ -272,6 +272,7 @@ Public Class frmRightSide
 
     Private Sub TextBoxCopy_TextChanged(sender As Object, e As EventArgs) Handles TextBoxCopy.TextChanged
         frmEngine.allWhiteSmoke()
+        checkLaunch()
     End Sub
 
     Private Sub picMin_Click(sender As Object, e As EventArgs) Handles picMin.Click

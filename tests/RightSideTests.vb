@@ -60,7 +60,10 @@ Public Class RightSideTests
         SelectAll(Panel.TextBoxCopy, "www.example.com")
         PressEnter()
         Raise(Panel.picEarth, "OnClick")
-        Assert.AreEqual({"speak: searching, cats", "speak: searching, cats", "speak: www.example.com , launched", "speak: launched"}, Spoken())
+        ' Words typed over the address are searched for.
+        Panel.TextBoxCopy.Text = "dogs"
+        PressEnter()
+        Assert.AreEqual({"speak: searching, cats", "speak: searching, cats", "speak: www.example.com , launched", "speak: launched", "speak: searching, dogs"}, Spoken())
     End Sub
 
     <Test>
