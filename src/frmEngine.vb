@@ -187,12 +187,12 @@ Public Class frmEngine
 
         unMute()
         Application.DoEvents()
+        CopySelected()
 
         If Clipboard.GetText = "" Then
             speak("there is nothing on the windows clipboard to reed.")
         Else
             Application.DoEvents()
-            CopySelected()
             Application.DoEvents()
             ' An empty string goes through speak, which cancels the current reading before the
             ' clipboard text is spoken.
