@@ -81,6 +81,7 @@ Public Class frmRightSide
         Application.DoEvents()
         frmIntroduction.WriteMe("paste1.txt", TextBoxP1.Text) 'save the paste 1 text
         frmIntroduction.WriteMe("paste2.txt", TextBoxP2.Text) 'save the paste 2 text
+        If Err.Number <> 0 Then frmEngine.speak("your notes and paste texts could not be saved")
 
     End Sub
 

@@ -77,6 +77,7 @@ Public Class frmTexts
         Application.DoEvents()
         frmIntroduction.WriteMe("paste1.txt", TextBoxP1.Text)
         frmIntroduction.WriteMe("paste2.txt", TextBoxP2.Text)
+        If Err.Number <> 0 Then frmEngine.speak("your notes and paste texts could not be saved")
 
     End Sub
 
