@@ -188,11 +188,11 @@ Public Class frmEngine
         unMute()
         Application.DoEvents()
         CopySelected()
+        Application.DoEvents()
 
         If Clipboard.GetText = "" Then
             speak("there is nothing on the windows clipboard to reed.")
         Else
-            Application.DoEvents()
             Application.DoEvents()
             ' An empty string goes through speak, which cancels the current reading before the
             ' clipboard text is spoken.
