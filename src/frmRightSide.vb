@@ -41,28 +41,28 @@ Public Class frmRightSide
         If Left > (frmEngine.screenWidth - Width * 2 / 3) Then RightSideHide()
     End Sub
 
-    Private Sub Me1(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmRightSide_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
         dragDown()
     End Sub
 
-    Private Sub Me2(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub frmRightSide_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
         dragMove()
     End Sub
-    Private Sub Me3(sender As Object, e As MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub frmRightSide_MouseUp(sender As Object, e As MouseEventArgs) Handles MyBase.MouseUp
         dragUp()
     End Sub
 
-    Private Sub lblInfoTextBuddy1(sender As Object, e As MouseEventArgs) Handles lblInfoTextBuddy.MouseDown
+    Private Sub lblInfoTextBuddy_MouseDown(sender As Object, e As MouseEventArgs) Handles lblInfoTextBuddy.MouseDown
         dragDown()
     End Sub
-    Private Sub lblInfoTextBuddy2(sender As Object, e As MouseEventArgs) Handles lblInfoTextBuddy.MouseMove
+    Private Sub lblInfoTextBuddy_MouseMove(sender As Object, e As MouseEventArgs) Handles lblInfoTextBuddy.MouseMove
         dragMove()
     End Sub
-    Private Sub lblInfoTextBuddy3(sender As Object, e As MouseEventArgs) Handles lblInfoTextBuddy.MouseUp
+    Private Sub lblInfoTextBuddy_MouseUp(sender As Object, e As MouseEventArgs) Handles lblInfoTextBuddy.MouseUp
         dragUp()
     End Sub
 
-    Private Sub frmTexts_Click(sender As Object, e As EventArgs) Handles Me.Click
+    Private Sub frmRightSide_Click(sender As Object, e As EventArgs) Handles Me.Click
         frmEngine.speak("")
         frmEngine.allWhiteSmoke()
 

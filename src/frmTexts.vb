@@ -47,19 +47,19 @@ Public Class frmTexts
         frmEngine.speak("")
     End Sub
 
-    Private Sub Me1(ByVal sender As Object, _
+    Private Sub frmTexts_MouseDown(ByVal sender As Object, _
                     ByVal e As System.Windows.Forms.MouseEventArgs) _
                     Handles Me.MouseDown
         dragDown()
     End Sub
 
-    Private Sub Me2(ByVal sender As Object, _
+    Private Sub frmTexts_MouseMove(ByVal sender As Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles Me.MouseMove
         dragMove()
     End Sub
 
-    Private Sub Me3(ByVal sender As Object, _
+    Private Sub frmTexts_MouseUp(ByVal sender As Object, _
                     ByVal e As System.Windows.Forms.MouseEventArgs) _
                     Handles Me.MouseUp
         dragUp()
