@@ -283,17 +283,17 @@ Public Class frmEngine
         swListen = 0
     End Sub
 
-    Sub Sleep(ByRef xxx)
-        Thread.Sleep(xxx)
+    Sub Sleep(ByRef milliseconds)
+        Thread.Sleep(milliseconds)
     End Sub
 
-    Sub speak(ByVal xxx)
+    Sub speak(ByVal text)
         On Error Resume Next
         Application.DoEvents()
         ' Any speech in progress or queued is cancelled, so each call replaces what is being read
         ' rather than queuing after it.
         synth.SpeakAsyncCancelAll()
-        synth.SpeakAsync(LCase(xxx))
+        synth.SpeakAsync(LCase(text))
 
     End Sub
 
