@@ -194,7 +194,7 @@ Public Class frmRightSide
 
     Sub RightSideShow()
         ' Starts fully off screen, then slides left one pixel per step.
-        Left = frmEngine.screenWidth - 0
+        Left = frmEngine.screenWidth
         showFromRight()
 
         TextBox6.Select(0, 0)
@@ -261,7 +261,7 @@ Public Class frmRightSide
     Private Sub TextBoxCopy_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxCopy.KeyPress
         On Error Resume Next
         'if enter is pressed, search or launch depending on which icon is shown
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Enter follows whichever icon checkLaunch made visible.
             If picGoogle.Visible Then
                 Google()

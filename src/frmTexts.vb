@@ -265,7 +265,7 @@ Public Class frmTexts
     End Sub
 
     Public Sub textShow()
-        Me.Left = frmEngine.screenWidth - 0
+        Me.Left = frmEngine.screenWidth
         showFromRight()
         TextBox6.Select(0, 0)
         TextBox6.Focus()
@@ -327,7 +327,7 @@ Public Class frmTexts
     Private Sub TextBoxCopy_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxCopy.KeyPress
         On Error Resume Next
         ' Enter runs whichever action the visible icon stands for.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If picGoogle.Visible = True Then
                 Google()
             Else
