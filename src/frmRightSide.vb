@@ -354,7 +354,6 @@ Public Class frmRightSide
         On Error Resume Next
 
         frmEngine.allWhiteSmoke()
-        SelectedText = TextBox6.SelectedText
 
         ' Removing CR and LF without a space joins lines, e.g. "foo" and "bar" on two lines become
         ' "foobar", so TextBoxCopy and checkLaunch get one line.
